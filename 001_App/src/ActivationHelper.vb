@@ -194,6 +194,38 @@ Public Class ActivationHelper
 
     End Sub
 
+    ''' <summary>
+    ''' 暗号化ファイルを復号化する処理（拡張子を除いたパスに書き出す）
+    ''' </summary>
+    ''' <param name="inEncFile">暗号化ファイル</param>
+    ''' <param name="key"></param>
+    ''' <remarks></remarks>
+    Public Sub DecryptFile(ByVal inEncFile As String, ByVal key As String)
+
+        Try
+            'シンメトリックアルゴリズムの作成（EncryptFileと同じキー）
+            Dim gkai As New System.Security.Cryptography.DESCryptoServiceProvider()
+            Dim bufTxt As Byte() = System.Text.Encoding.UTF8.GetBytes(key)
+            gkai.Key = FoldKey(bufTxt, gkai.Key.Length)
+            gkai.IV = FoldKey(bufTxt, gkai.IV.Length)
+            '暗号化ファイルを読み込みながら復号化
+            Dim encFile As New System.IO.FileStream( _
+                inEncFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Dim cDecFile As New System.Security.Cryptography.CryptoStream( _
+                encFile, gkai.CreateDecryptor(), System.Security.Cryptography.CryptoStreamMode.Read)
+            '復号化したファイルの作成
+            Dim decFile As New System.IO.FileStream( _
+                System.IO.Path.ChangeExtension(inEncFile, Nothing), System.IO.FileMode.Create, System.IO.FileAccess.Write)
+            cDecFile.CopyTo(decFile)
+
+            decFile.Close()
+            cDecFile.Close()
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Sub
+
 
     ''' <summary>
     ''' キーを生成する関数

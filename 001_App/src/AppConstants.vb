@@ -1,5 +1,6 @@
 Public Class AppConstants
     Public Declare Function ShowWindow Lib "user32.dll" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
+    Public Const SW_MINIMIZE As Integer = 6
 
 #Region "起動時チェック"
 

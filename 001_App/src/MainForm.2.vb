@@ -10,7 +10,7 @@ Partial Public Class MainForm
             ' disabled or hidden Button9 makes this link do nothing.
             Button9.PerformClick()
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -24,7 +24,7 @@ Partial Public Class MainForm
             ' Button7 cannot be selected.
             Button7.PerformClick()
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -37,7 +37,7 @@ Partial Public Class MainForm
             ' This link forwards to Button6 in the same way.
             Button6.PerformClick()
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class MainForm
             ' This link forwards to Button5 in the same way.
             Button5.PerformClick()
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -83,7 +83,7 @@ Partial Public Class MainForm
                 ShowHelpLinkLabel.ForeColor = Color.Red
             End If
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -111,7 +111,7 @@ Partial Public Class MainForm
                 ShowHelpLinkLabel.ForeColor = Color.Blue
             End If
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -138,7 +138,7 @@ Partial Public Class MainForm
             ' e arguments are never read there.
             UpdatePrimaryImage(Nothing, Nothing)
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class MainForm
             ' ApplyMultiMode makes.
             UpdateSecondaryImage(Nothing, Nothing)
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -224,7 +224,7 @@ Partial Public Class MainForm
                 End If
             End If
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class MainForm
                 End If
             End If
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
@@ -274,7 +274,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : 作成の処理をする
     '-------------------------------------------------------------------------------
-    Private Sub OpenSelectedDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ym.Click
+    Private Sub OpenSelectedDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             Dim ProcessStartInfo As New ProcessStartInfo
             Dim Process As New Process
@@ -399,7 +399,7 @@ Partial Public Class MainForm
             MsgBox(AppConstants.ExcelNotInstalledMessage, MsgBoxStyle.OkOnly + vbCritical, AppConstants.AppName)
             If Not Cursor() = Cursors.Default Then Cursor = Cursors.Default
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
             If Not Cursor() = Cursors.Default Then Cursor = Cursors.Default
         End Try
@@ -408,7 +408,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : レジストリの書き込み処理
     '-------------------------------------------------------------------------------
-    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xw.Click
+    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             ' Focus moves to Button9 before the field values are read.
             Button9.Focus()
@@ -433,7 +433,7 @@ Partial Public Class MainForm
             registry.Close()
             MsgBox(AppConstants.CompanyInfoSavedMessage, vbOKOnly + vbInformation, AppConstants.AppName)
         Catch ex As Exception
-            ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+            ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub

@@ -155,7 +155,7 @@ Partial Public Class MainForm
       End If
     Catch ex As Exception
       ' The full exception text goes to the log, while the user sees only the message.
-      ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+      ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
     End Try
   End Sub
@@ -163,20 +163,20 @@ Partial Public Class MainForm
   ''' <summary>
   ''' The URL opens with the shell's default handler. Failures are logged and shown, not rethrown.
   ''' </summary>
-  Private Sub OpenFirstLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductSiteLink.Click
+  Private Sub OpenFirstLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPagesLinkLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.ProductWebsiteUrl)
     Catch ex As Exception
-      ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+      ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
     End Try
   End Sub
 
-  Private Sub OpenSecondLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportSiteLink.Click
+  Private Sub OpenSecondLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.SupportQuestionUrl)
     Catch ex As Exception
-      ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+      ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
     End Try
   End Sub
@@ -185,7 +185,7 @@ Partial Public Class MainForm
   ''' Win32Exception is taken to mean no program opens the manual, so it gets its own message and is
   ''' not logged. Other errors are logged.
   ''' </summary>
-  Private Sub LaunchLocalTool(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualLink.Click
+  Private Sub LaunchLocalTool(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelpLinkLabel.Click
     Try
       Dim psi As New System.Diagnostics.ProcessStartInfo
 
@@ -200,7 +200,7 @@ Partial Public Class MainForm
     Catch ex As System.ComponentModel.Win32Exception
       MsgBox(AppConstants.AdobeReaderNotInstalledMessage, MsgBoxStyle.Critical, AppConstants.AppName)
     Catch ex As Exception
-      ErrorLogger.tl(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
+      ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
     End Try
   End Sub

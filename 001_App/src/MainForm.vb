@@ -74,7 +74,7 @@ Partial Public Class MainForm
 
 #Region "---イベント処理 (Form1)---"
 
-    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebsiteLink.Click
+    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         Try
 

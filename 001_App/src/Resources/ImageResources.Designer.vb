@@ -37,6 +37,13 @@ Friend Module ImageResources
         End Set
     End Property
     
+    Friend ReadOnly Property BackCompany() As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = Manager.GetObject("Back_company", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+    
     Friend ReadOnly Property BackLicense() As System.Drawing.Bitmap
         Get
             Dim obj As Object = Manager.GetObject("Back_license", resourceCulture)

@@ -39,3 +39,14 @@ Partial Friend NotInheritable Class AppSettings
     End Property
 End Class
 End Namespace
+
+Namespace My
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.App.Support.AppSettings
+            Get
+                Return Global.App.Support.AppSettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

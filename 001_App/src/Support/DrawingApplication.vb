@@ -2,8 +2,8 @@ Imports System.Drawing.Bitmap
 Imports System.Drawing.Imaging
 Imports Microsoft.Win32 'レジストリ処理で使用
 
-Namespace Support
-Partial Class DrawingApplication
+Namespace My
+Partial Friend Class MyApplication
     Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 
     'プログラムより前に起動する処理
@@ -86,7 +86,7 @@ Partial Class DrawingApplication
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Protected Overrides Sub OnCreateSplashScreen()
-        Me.SplashScreen = My.Forms.SplashScreen
+        Me.SplashScreen = My.Forms.AboutBox
     End Sub
 
 End Class

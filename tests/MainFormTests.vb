@@ -14,7 +14,9 @@ Public Class MainFormTests
         Dim first() As String = AppConstants.SerialLines
         Assert.True(File.Exists(CommonData & AppConstants.DllFilePath))
         Assert.False(File.Exists(CommonData & AppConstants.TextFilePath))
-        Assert.Equal(AppConstants.NumberLabel, Registry.CurrentUser.OpenSubKey(AppConstants.SettingRegistryPath).GetValue(AppConstants.RegistryDataValueName))
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(AppConstants.SettingRegistryPath)
+            Assert.Equal(AppConstants.NumberLabel, key.GetValue(AppConstants.RegistryDataValueName))
+        End Using
         Assert.True(Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & AppConstants.PathSeparator & AppConstants.AppName))
 
         AppConstants.SerialLines = Nothing
@@ -24,13 +26,15 @@ Public Class MainFormTests
     End Sub
 
     <Fact> Public Sub LoadShowsTrialModeStoresTheVersionAndReadsTheCompany()
-        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(AppConstants.CompanyRegistryPath)
-        key.SetValue(AppConstants.NameLabel, "テスト不動産")
-        key.Close()
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(AppConstants.CompanyRegistryPath)
+            key.SetValue(AppConstants.NameLabel, "テスト不動産")
+        End Using
         Using form As MainForm = ShowMainForm()
             Assert.True(form.NameLabel.Visible)
             Assert.Equal("1.0.0", form.Label23.Text)
-            Assert.Equal("1.0.0", Registry.CurrentUser.OpenSubKey(AppConstants.CompanyRegistryPath).GetValue(AppConstants.VersionKey))
+            Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(AppConstants.CompanyRegistryPath)
+                Assert.Equal("1.0.0", key.GetValue(AppConstants.VersionKey))
+            End Using
             Assert.Equal(67, form.ComboBox2.Items.Count)
             Assert.Equal(16, form.ComboBox1.Items.Count)
             Assert.Equal("テスト不動産", form.TextBox9.Text)
@@ -116,10 +120,11 @@ Public Class MainFormTests
             form.ComboBox2.Text = "大阪府知事免許"
             Assert.Equal({AppConstants.CompanyInfoSavedMessage}, Click(form.Button2))
         End Using
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(AppConstants.CompanyRegistryPath)
-        Assert.Equal("株式会社テスト", key.GetValue(AppConstants.NameLabel))
-        Assert.Equal("06-1111-2222", key.GetValue(AppConstants.TelLabel))
-        Assert.Equal("大阪府知事免許", key.GetValue(AppConstants.LicenseLabel))
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(AppConstants.CompanyRegistryPath)
+            Assert.Equal("株式会社テスト", key.GetValue(AppConstants.NameLabel))
+            Assert.Equal("06-1111-2222", key.GetValue(AppConstants.TelLabel))
+            Assert.Equal("大阪府知事免許", key.GetValue(AppConstants.LicenseLabel))
+        End Using
     End Sub
 
     <Fact> Public Sub ExitRemovesTheSettingsFile()

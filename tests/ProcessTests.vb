@@ -79,9 +79,9 @@ Public Class ProcessTests
         File.WriteAllText(Path.Combine(install, "data", "01.xls"), String.Empty)
         File.SetAttributes(Path.Combine(install, "data", "01.xls"), FileAttributes.ReadOnly)
         Directory.CreateDirectory(company)
-        Dim installKey As RegistryKey = Registry.ClassesRoot.CreateSubKey("SOFTWARE\SOLMEVIA")
-        installKey.SetValue("InstallPath", install)
-        installKey.Close()
+        Using key As RegistryKey = Registry.ClassesRoot.CreateSubKey("SOFTWARE\SOLMEVIA")
+            key.SetValue("InstallPath", install)
+        End Using
         Registry.LocalMachine.CreateSubKey(Uninstall).Close()
         Registry.CurrentUser.CreateSubKey(AppConstants.SettingRegistryPath).Close()
         Registry.CurrentUser.CreateSubKey(AppConstants.PswckrSetupRegistryPath).Close()

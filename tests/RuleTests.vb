@@ -87,10 +87,10 @@ Public Class RuleTests
             Assert.Equal("FAX：", form.SortComboBox.Text)
         End Using
 
-        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(AppConstants.CompanyRegistryPath)
-        key.SetValue(AppConstants.Other1Label, "URL：")
-        key.SetValue(AppConstants.Other2Label, String.Empty)
-        key.Close()
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(AppConstants.CompanyRegistryPath)
+            key.SetValue(AppConstants.Other1Label, "URL：")
+            key.SetValue(AppConstants.Other2Label, String.Empty)
+        End Using
         Using form As MainForm = ShowMainForm()
             Assert.Equal("URL：", form.ComboBox3.Text)
             Assert.Equal(String.Empty, form.SortComboBox.Text)

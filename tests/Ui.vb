@@ -61,7 +61,7 @@ Friend Module Ui
     End Function
 
     Friend Sub DeleteKey(ByVal path As String)
-        If Registry.CurrentUser.OpenSubKey(path) IsNot Nothing Then Registry.CurrentUser.DeleteSubKeyTree(path)
+        Registry.CurrentUser.DeleteSubKeyTree(path, False)
     End Sub
 
     Friend Function Wait(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean

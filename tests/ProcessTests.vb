@@ -1,8 +1,9 @@
+Imports System.Runtime.InteropServices
 Imports App
 
 ''' <summary>
 ''' Jobs that end their own process: each program runs as a process on the tests' display, and its
-''' windows are found and clicked with xdotool.
+''' windows are found through Xlib and clicked with xdotool.
 ''' </summary>
 Public Class ProcessTests
 
@@ -12,38 +13,99 @@ Public Class ProcessTests
     Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (ByVal display As IntPtr) As IntPtr
     Private Declare Function XInternAtom Lib "libX11.so.6" (ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Integer) As IntPtr
     Private Declare Function XChangeProperty Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal prop As IntPtr, ByVal type As IntPtr, ByVal format As Integer, ByVal mode As Integer, ByRef data As IntPtr, ByVal count As Integer) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+    Private Declare Function XQueryTree Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef children As IntPtr, ByRef count As Integer) As Integer
+    Private Declare Function XGetWindowAttributes Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal attributes As IntPtr) As Integer
+    Private Declare Function XFetchName Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByRef name As IntPtr) As Integer
+    Private Declare Function XFree Lib "libX11.so.6" (ByVal data As IntPtr) As Integer
+    Private Declare Function XSetErrorHandler Lib "libX11.so.6" (ByVal handler As XErrorHandler) As IntPtr
+    Private Declare Function XSetErrorHandler Lib "libX11.so.6" (ByVal handler As IntPtr) As IntPtr
+
+    Private Delegate Function XErrorHandler(ByVal display As IntPtr, ByVal errorEvent As IntPtr) As Integer
+
+    ''' <summary>
+    ''' The tests' own connection to the display, held open throughout: when its last client leaves, the X
+    ''' server resets, and a program that starts just then cannot open the display.
+    ''' </summary>
+    Private Shared ReadOnly Display As IntPtr = XOpenDisplay(IntPtr.Zero)
+
+    ''' <summary>A window that closes while it is looked at is skipped, not fatal.</summary>
+    Private Shared ReadOnly IgnoreErrors As XErrorHandler = Function(display, errorEvent) 0
+
+    ''' <summary>What the started programs wrote to standard error, for the failure messages.</summary>
+    Private Shared ReadOnly Errors As New Text.StringBuilder
 
     Private Shared Function Run(ByVal exe As String, Optional ByVal args As String = "") As Process
-        Return Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {.UseShellExecute = False})
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {.UseShellExecute = False, .RedirectStandardError = True})
+        AddHandler program.ErrorDataReceived, Sub(sender, e)
+                                                  SyncLock Errors
+                                                      Errors.AppendLine(e.Data)
+                                                  End SyncLock
+                                              End Sub
+        program.BeginErrorReadLine()
+        Return program
     End Function
 
-    Private Shared Function Xdotool(ByVal args As String) As String()
-        Dim xdo As Process = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
-        Dim lines() As String = xdo.StandardOutput.ReadToEnd.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        xdo.WaitForExit()
-        Return lines
+    ''' <summary>
+    ''' The shown window under the parent whose title or text is the name, or zero. The search runs in
+    ''' this process: a short-lived helper process could end while the uninstaller reads the names of
+    ''' the running processes, which Mono then refuses.
+    ''' </summary>
+    Private Shared Function Find(ByVal display As IntPtr, ByVal parent As IntPtr, ByVal name As String) As IntPtr
+        Dim root, up, children As IntPtr
+        Dim count As Integer
+        If XQueryTree(display, parent, root, up, children, count) = 0 Then Return IntPtr.Zero
+        Try
+            For i As Integer = 0 To count - 1
+                Dim child As IntPtr = Marshal.ReadIntPtr(children, i * IntPtr.Size)
+                If Shown(display, child) Then
+                    Dim text As IntPtr
+                    If XFetchName(display, child, text) <> 0 Then
+                        ' Mono stores the title as UTF-8, which is what PtrToStringAnsi reads on Linux.
+                        Dim title As String = Marshal.PtrToStringAnsi(text)
+                        XFree(text)
+                        If title = name Then Return child
+                    End If
+                    Dim found As IntPtr = Find(display, child, name)
+                    If found <> IntPtr.Zero Then Return found
+                End If
+            Next
+        Finally
+            If children <> IntPtr.Zero Then XFree(children)
+        End Try
+        Return IntPtr.Zero
+    End Function
+
+    ''' <summary>Whether the window and all that hold it are mapped (XWindowAttributes.map_state is IsViewable).</summary>
+    Private Shared Function Shown(ByVal display As IntPtr, ByVal window As IntPtr) As Boolean
+        Dim attributes As IntPtr = Marshal.AllocHGlobal(136)
+        Try
+            Return XGetWindowAttributes(display, window, attributes) <> 0 AndAlso Marshal.ReadInt32(attributes, 92) = 2
+        Finally
+            Marshal.FreeHGlobal(attributes)
+        End Try
     End Function
 
     ''' <summary>The id of the shown window whose title or text is the name, after waiting for it.</summary>
-    Private Shared Function Window(ByVal name As String) As String
-        Dim id As String = Nothing
+    Private Shared Function Window(ByVal name As String) As IntPtr
+        Dim id As IntPtr
         Assert.True(Wait(Function()
-                             id = Xdotool("search --onlyvisible --name .").FirstOrDefault(Function(w) Xdotool("getwindowname " & w).FirstOrDefault = name)
-                             Return id IsNot Nothing
-                         End Function), name)
+                             Dim previous As IntPtr = XSetErrorHandler(IgnoreErrors)
+                             id = Find(Display, XDefaultRootWindow(Display), name)
+                             XSetErrorHandler(previous)
+                             Return id <> IntPtr.Zero
+                         End Function), name & vbLf & Errors.ToString)
         Return id
     End Function
 
     Private Shared Sub ClickWindow(ByVal name As String)
-        Xdotool("mousemove --window " & Window(name) & " 5 5 click 1")
+        Process.Start(New ProcessStartInfo("xdotool", "mousemove --window " & Window(name).ToString & " 5 5 click 1") With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
     ''' <summary>Makes the window the active one, as a window manager does when the user picks it.</summary>
     Private Shared Sub Activate(ByVal name As String)
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", 0), New IntPtr(33), 32, 0, New IntPtr(CLng(Window(name))), 1)
-        XCloseDisplay(display)
+        XChangeProperty(Display, XDefaultRootWindow(Display), XInternAtom(Display, "_NET_ACTIVE_WINDOW", 0), New IntPtr(33), 32, 0, Window(name), 1)
+        XFlush(Display)
     End Sub
 
     <Fact> Public Sub SecondStartIsToldTheProgramIsRunning()

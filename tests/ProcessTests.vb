@@ -51,22 +51,22 @@ Public Class ProcessTests
     ''' this process: a short-lived helper process could end while the uninstaller reads the names of
     ''' the running processes, which Mono then refuses.
     ''' </summary>
-    Private Shared Function Find(ByVal display As IntPtr, ByVal parent As IntPtr, ByVal name As String) As IntPtr
+    Private Shared Function Find(ByVal parent As IntPtr, ByVal name As String) As IntPtr
         Dim root, up, children As IntPtr
         Dim count As Integer
-        If XQueryTree(display, parent, root, up, children, count) = 0 Then Return IntPtr.Zero
+        If XQueryTree(Display, parent, root, up, children, count) = 0 Then Return IntPtr.Zero
         Try
             For i As Integer = 0 To count - 1
                 Dim child As IntPtr = Marshal.ReadIntPtr(children, i * IntPtr.Size)
-                If Shown(display, child) Then
+                If Shown(child) Then
                     Dim text As IntPtr
-                    If XFetchName(display, child, text) <> 0 Then
+                    If XFetchName(Display, child, text) <> 0 Then
                         ' Mono stores the title as UTF-8, which is what PtrToStringAnsi reads on Linux.
                         Dim title As String = Marshal.PtrToStringAnsi(text)
                         XFree(text)
                         If title = name Then Return child
                     End If
-                    Dim found As IntPtr = Find(display, child, name)
+                    Dim found As IntPtr = Find(child, name)
                     If found <> IntPtr.Zero Then Return found
                 End If
             Next
@@ -77,13 +77,22 @@ Public Class ProcessTests
     End Function
 
     ''' <summary>Whether the window and all that hold it are mapped (XWindowAttributes.map_state is IsViewable).</summary>
-    Private Shared Function Shown(ByVal display As IntPtr, ByVal window As IntPtr) As Boolean
+    Private Shared Function Shown(ByVal window As IntPtr) As Boolean
         Dim attributes As IntPtr = Marshal.AllocHGlobal(136)
         Try
-            Return XGetWindowAttributes(display, window, attributes) <> 0 AndAlso Marshal.ReadInt32(attributes, 92) = 2
+            Return XGetWindowAttributes(Display, window, attributes) <> 0 AndAlso Marshal.ReadInt32(attributes, 92) = 2
         Finally
             Marshal.FreeHGlobal(attributes)
         End Try
+    End Function
+
+    Private Shared Function Wait(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim limit As Date = Now.AddSeconds(30)
+        Do Until condition()
+            If Now > limit Then Return False
+            Threading.Thread.Sleep(200)
+        Loop
+        Return True
     End Function
 
     ''' <summary>The id of the shown window whose title or text is the name, after waiting for it.</summary>
@@ -91,7 +100,7 @@ Public Class ProcessTests
         Dim id As IntPtr
         Assert.True(Wait(Function()
                              Dim previous As IntPtr = XSetErrorHandler(IgnoreErrors)
-                             id = Find(Display, XDefaultRootWindow(Display), name)
+                             id = Find(XDefaultRootWindow(Display), name)
                              XSetErrorHandler(previous)
                              Return id <> IntPtr.Zero
                          End Function), name & vbLf & Errors.ToString)

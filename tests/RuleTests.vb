@@ -1,4 +1,3 @@
-Imports System.Text.RegularExpressions
 Imports App
 
 ''' <summary>
@@ -81,7 +80,7 @@ Public Class RuleTests
     End Sub
 
     <Fact> Public Sub ContactLabelsDefaultToTelAndFaxOnlyWithoutStoredValues()
-        DeleteKey(AppConstants.CompanyRegistryPath)
+        Registry.CurrentUser.DeleteSubKeyTree(AppConstants.CompanyRegistryPath, False)
         Using form As MainForm = ShowMainForm()
             Assert.Equal("TEL：", form.ComboBox3.Text)
             Assert.Equal("FAX：", form.SortComboBox.Text)

@@ -60,17 +60,4 @@ Friend Module Ui
         Return Answer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(label, New Object() {EventArgs.Empty}))
     End Function
 
-    Friend Sub DeleteKey(ByVal path As String)
-        Registry.CurrentUser.DeleteSubKeyTree(path, False)
-    End Sub
-
-    Friend Function Wait(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean
-        Dim limit As Date = Now.AddSeconds(seconds)
-        Do Until condition()
-            If Now > limit Then Return False
-            Threading.Thread.Sleep(200)
-        Loop
-        Return True
-    End Function
-
 End Module

@@ -35,8 +35,8 @@ Public Class ProcessTests
     ''' <summary>What the started programs wrote to standard error, for the failure messages.</summary>
     Private Shared ReadOnly Errors As New Text.StringBuilder
 
-    Private Shared Function Run(ByVal exe As String, Optional ByVal args As String = "") As Process
-        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {.UseShellExecute = False, .RedirectStandardError = True})
+    Private Shared Function Run(ByVal exe As String, Optional ByVal args As String = "", Optional ByVal host As String = "mono") As Process
+        Dim program As Process = Process.Start(New ProcessStartInfo(host, """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {.UseShellExecute = False, .RedirectStandardError = True})
         AddHandler program.ErrorDataReceived, Sub(sender, e)
                                                   SyncLock Errors
                                                       Errors.AppendLine(e.Data)
@@ -107,8 +107,12 @@ Public Class ProcessTests
         Return id
     End Function
 
+    ''' <summary>
+    ''' xdotool stays a while after the click: after Yes the uninstaller reads the names of the running
+    ''' processes, which Mono refuses for one that ends meanwhile.
+    ''' </summary>
     Private Shared Sub ClickWindow(ByVal name As String)
-        Process.Start(New ProcessStartInfo("xdotool", "mousemove --window " & Window(name).ToString & " 5 5 click 1") With {.UseShellExecute = False}).WaitForExit()
+        Process.Start(New ProcessStartInfo("xdotool", "mousemove --window " & Window(name).ToString & " 5 5 click 1 sleep 2") With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
     ''' <summary>Makes the window the active one, as a window manager does when the user picks it.</summary>
@@ -137,6 +141,22 @@ Public Class ProcessTests
         ClickWindow("OK")
         Assert.True(uninstaller.WaitForExit(30000))
         Assert.True(Directory.Exists(company))
+    End Sub
+
+    <Fact> Public Sub UninstallerAnsweredNoLeavesTheProgramRunning()
+        ' Mono names a process after its executable file, so the program runs in a copy of mono under its own name.
+        Dim host As String = Path.Combine(Path.GetTempPath(), "deluxe_Bukken")
+        File.Copy("/usr/bin/mono-sgen", host, True)
+        Dim program As Process = Run("deluxe_Bukken.exe", host:=host)
+        Try
+            Window("ようこそ")
+            Dim uninstaller As Process = Run("App.exe", "1234567890")
+            ClickWindow("No")
+            Assert.True(uninstaller.WaitForExit(30000))
+            Assert.False(program.HasExited)
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
     End Sub
 
     <Fact> Public Sub UninstallerRemovesTheShortcutsFoldersAndKeys()

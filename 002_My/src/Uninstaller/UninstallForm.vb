@@ -48,6 +48,13 @@ Public Class UninstallForm
             End
         End If
 
+        ' Answering No ends the process before the running program is killed.
+        If MsgBox(P_TITLE & vbCrLf & P_CONFIRM1, MsgBoxStyle.Critical Or _
+            MsgBoxStyle.YesNo Or MsgBoxStyle.Question, P_TITLE) = _
+            MsgBoxResult.No Then
+            End
+        End If
+
         '残っているプロセスを殺す
         Dim ps() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcesses()
         For Each proc In ps
@@ -59,14 +66,6 @@ Public Class UninstallForm
                 Exit For
             End If
         Next
-
-        ' Answering No ends the process, but the running program has already been killed by this
-        ' point.
-        If MsgBox(P_TITLE & vbCrLf & P_CONFIRM1, MsgBoxStyle.Critical Or _
-            MsgBoxStyle.YesNo Or MsgBoxStyle.Question, P_TITLE) = _
-            MsgBoxResult.No Then
-            End
-        End If
     End Sub
 
     Private Sub UninstallForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated

@@ -71,7 +71,8 @@ Public Class UninstallForm
     Private Sub UninstallForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
         ' ProgressTimer only animates the bar. The first FinishTimer tick, 2000 ms later, starts
-        ' the removal.
+        ' the removal. Only the first activation starts them.
+        RemoveHandler MyBase.Activated, AddressOf UninstallForm_Activated
         ProgressTimer.Enabled = True
         FinishTimer.Enabled = True
         Application.DoEvents()
@@ -129,6 +130,7 @@ Public Class UninstallForm
         store = Registry.ClassesRoot.OpenSubKey(P_SOLMEVIARegistryKey1, False)
         If Not store Is Nothing Then
             dirStorage = CStr(store.GetValue(P_InstallPath))
+            store.Close()
             If System.IO.Directory.Exists(dirStorage) Then
                 DeleteDirectory(dirStorage)
             End If
@@ -146,24 +148,36 @@ Public Class UninstallForm
             DeleteDirectory(P_SubKey3)
         End If
         Thread.Sleep(200)
-        If Registry.CurrentUser.OpenSubKey(P_SOLMEVIARegistryKey2) IsNot Nothing Then
+        store = Registry.CurrentUser.OpenSubKey(P_SOLMEVIARegistryKey2)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.CurrentUser.DeleteSubKeyTree(P_SOLMEVIARegistryKey2)
         End If
-        If Registry.ClassesRoot.OpenSubKey(P_SOLMEVIARegistryKey1) IsNot Nothing Then
+        store = Registry.ClassesRoot.OpenSubKey(P_SOLMEVIARegistryKey1)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.ClassesRoot.DeleteSubKeyTree(P_SOLMEVIARegistryKey1)
         End If
-        If Registry.LocalMachine.OpenSubKey(P_SOLMEVIARegistryKey3) IsNot Nothing Then
+        store = Registry.LocalMachine.OpenSubKey(P_SOLMEVIARegistryKey3)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.LocalMachine.DeleteSubKeyTree(P_SOLMEVIARegistryKey3)
         End If
 
         '画面パスワードのレジストリ
-        If Registry.CurrentUser.OpenSubKey(P_PSWCKR) IsNot Nothing Then
+        store = Registry.CurrentUser.OpenSubKey(P_PSWCKR)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.CurrentUser.DeleteSubKeyTree(P_PSWCKR)
         End If
-        If Registry.CurrentUser.OpenSubKey(P_PSWCKR2) IsNot Nothing Then
+        store = Registry.CurrentUser.OpenSubKey(P_PSWCKR2)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.CurrentUser.DeleteSubKeyTree(P_PSWCKR2)
         End If
-        If Registry.CurrentUser.OpenSubKey(P_PSWCKRTWO) IsNot Nothing Then
+        store = Registry.CurrentUser.OpenSubKey(P_PSWCKRTWO)
+        If store IsNot Nothing Then
+            store.Close()
             Registry.CurrentUser.DeleteSubKeyTree(P_PSWCKRTWO)
         End If
 

@@ -50,8 +50,20 @@ Public Class ActivationHelper
                                 strOS = AppConstants.WindowsServer2003Name
                         End Select
                     ElseIf ver.Major = 6 Then
-                        'VISTA
-                        strOS = AppConstants.WindowsVistaName
+                        Select Case ver.Minor
+                            Case 0
+                                'VISTA
+                                strOS = AppConstants.WindowsVistaName
+                            Case 1
+                                '7
+                                strOS = AppConstants.Windows7Name
+                            Case Else
+                                '8 or 8.1
+                                strOS = AppConstants.Windows8Name
+                        End Select
+                    ElseIf ver.Major = 10 Then
+                        '10
+                        strOS = AppConstants.Windows10Name
                     End If
             End Select
         Catch ex As Exception

@@ -114,6 +114,9 @@ Public Class AppConstants
     Public Shared ReadOnly WindowsXpName As String = "Windows XP"
     Public Shared ReadOnly WindowsServer2003Name As String = "Windows Server 2003"
     Public Shared ReadOnly WindowsVistaName As String = "Windows VISTA"
+    Public Shared ReadOnly Windows7Name As String = "Windows 7"
+    Public Shared ReadOnly Windows8Name As String = "Windows 8"
+    Public Shared ReadOnly Windows10Name As String = "Windows 10"
 
 #End Region
 

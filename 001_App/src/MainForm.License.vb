@@ -163,7 +163,7 @@ Partial Public Class MainForm
   ''' <summary>
   ''' The URL opens with the shell's default handler. Failures are logged and shown, not rethrown.
   ''' </summary>
-  Private Sub OpenFirstLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPagesLinkLabel.Click
+  Private Sub OpenProductSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPagesLinkLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.ProductWebsiteUrl)
     Catch ex As Exception
@@ -172,7 +172,7 @@ Partial Public Class MainForm
     End Try
   End Sub
 
-  Private Sub OpenSecondLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.Click
+  Private Sub OpenSupportSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.SupportQuestionUrl)
     Catch ex As Exception
@@ -185,7 +185,7 @@ Partial Public Class MainForm
   ''' Win32Exception is taken to mean no program opens the manual, so it gets its own message and is
   ''' not logged. Other errors are logged.
   ''' </summary>
-  Private Sub LaunchLocalTool(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelpLinkLabel.Click
+  Private Sub OpenManual(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelpLinkLabel.Click
     Try
       Dim psi As New System.Diagnostics.ProcessStartInfo
 
@@ -209,7 +209,7 @@ Partial Public Class MainForm
   ''' With flag True, RadioButton4 to 7 are enabled and the three labels hidden. With False, they
   ''' are disabled and the labels shown. All seven buttons are unchecked either way.
   ''' </summary>
-  Private Sub ResetCheckboxes(ByVal flag As Boolean)
+  Private Sub ResetKindOptions(ByVal flag As Boolean)
     Try
       Me.RadioButton10.Checked = False
       Me.RadioButton9.Checked = False

@@ -2,9 +2,9 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : フォームのクリック
+    '	処 理 名 : 「会社情報」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickPrimaryButton2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpLinkLabel.Click
+    Private Sub ClickCompanyButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpLinkLabel.Click
         Try
             ' PerformClick raises the button's Click only when the button can be selected. A
             ' disabled or hidden Button9 makes this link do nothing.
@@ -16,9 +16,9 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : モジュール選択肢のクリック
+    '	処 理 名 : 「ライセンス」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickSecondaryButton2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportLinkLabel.Click
+    Private Sub ClickLicenseButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportLinkLabel.Click
         Try
             ' This link reuses Button7's handler, so the same rule applies: nothing happens if
             ' Button7 cannot be selected.
@@ -30,9 +30,9 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : 作成のクリック
+    '	処 理 名 : 「サポート」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickTertiaryButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenLinkLabel.Click
+    Private Sub ClickSupportButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenLinkLabel.Click
         Try
             ' This link forwards to Button6 in the same way.
             Button6.PerformClick()
@@ -43,9 +43,9 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : フォルダオープンのクリック
+    '	処 理 名 : 「終了」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickQuaternaryButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintLinkLabel.Click
+    Private Sub ClickExitButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintLinkLabel.Click
         Try
             ' This link forwards to Button5 in the same way.
             Button5.PerformClick()
@@ -56,7 +56,7 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : ラベルカーソルの光のが動くの処理
+    '	処 理 名 : カーソルが乗ったラベルの色の切り替え
     '-------------------------------------------------------------------------------
     Private Sub HighlightLabelRed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.MouseHover, ShowPagesLinkLabel.MouseHover, ShowHelpLinkLabel.MouseHover, HelpLinkLabel.MouseHover, ExportLinkLabel.MouseHover, OpenLinkLabel.MouseHover, PrintLinkLabel.MouseHover, SaveLinkLabel.MouseHover, CloseLinkLabel.MouseHover
         Try
@@ -117,9 +117,9 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : 白図面の選択ボタン
+    '	処 理 名 : １物件の選択ボタン
     '-------------------------------------------------------------------------------
-    Private Sub ShowPrimaryPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged, RadioButton14.CheckedChanged
+    Private Sub ShowKindGroup1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged, RadioButton14.CheckedChanged
         Try
             ' Both group boxes are placed at the same point. Only one is visible at a time, so
             ' they take turns in one slot.
@@ -130,28 +130,28 @@ Partial Public Class MainForm
             ' This handler therefore runs twice when the layout is switched, and each step must be
             ' safe to repeat.
             If AppConstants.SerialLines(2) = False Then
-                ResetCheckboxes(False)
+                ResetKindOptions(False)
             Else
-                ResetCheckboxes(True)
+                ResetKindOptions(True)
             End If
             ' Passing Nothing just refreshes the preview for the current selection. The sender and
             ' e arguments are never read there.
-            UpdatePrimaryImage(Nothing, Nothing)
+            UpdateKind1Image(Nothing, Nothing)
         Catch ex As Exception
             ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
     '-------------------------------------------------------------------------------
-    '	処 理 名 : カラー図面の選択ボタン
+    '	処 理 名 : 複数物件の選択ボタン
     '-------------------------------------------------------------------------------
-    Private Sub ShowSecondaryPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged, RadioButton13.CheckedChanged
+    Private Sub ShowKindGroup2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged, RadioButton13.CheckedChanged
         Try
             GroupBox1.Location = New System.Drawing.Point(53, 292)
             GroupBox1.Visible = True
             GroupBox2.Visible = False
             If AppConstants.SerialLines(2) = False Then
-                ' Unlike the single-property panel, this passes the sender's name. The result
+                ' Unlike the single-property group, this passes the sender's name. The result
                 ' depends on which of RadioButton12 or RadioButton13 raised the event.
                 ApplyMultiMode(sender.name, False)
             Else
@@ -159,7 +159,7 @@ Partial Public Class MainForm
             End If
             ' The preview is refreshed after the mode is applied, so it reflects any changes that
             ' ApplyMultiMode makes.
-            UpdateSecondaryImage(Nothing, Nothing)
+            UpdateKind2Image(Nothing, Nothing)
         Catch ex As Exception
             ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
@@ -167,9 +167,9 @@ Partial Public Class MainForm
     End Sub
 
     '-------------------------------------------------------------------------------
-    '	処 理 名 : 白図面の選択肢決定
+    '	処 理 名 : １物件の選択肢決定
     '-------------------------------------------------------------------------------
-    Private Sub UpdatePrimaryImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged, RadioButton6.CheckedChanged, RadioButton7.CheckedChanged, RadioButton8.CheckedChanged, RadioButton9.CheckedChanged, RadioButton10.CheckedChanged, RadioButton5.CheckedChanged
+    Private Sub UpdateKind1Image(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged, RadioButton6.CheckedChanged, RadioButton7.CheckedChanged, RadioButton8.CheckedChanged, RadioButton9.CheckedChanged, RadioButton10.CheckedChanged, RadioButton5.CheckedChanged
         Try
             If RadioButton14.Checked Then
                 ' The image is cleared first, so a selection with no matching type leaves the
@@ -229,9 +229,9 @@ Partial Public Class MainForm
         End Try
     End Sub
     '-------------------------------------------------------------------------------
-    '	処 理 名 : カラー図面の選択肢決定
+    '	処 理 名 : 複数物件の選択肢決定
     '-------------------------------------------------------------------------------
-    Private Sub UpdateSecondaryImage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged
+    Private Sub UpdateKind2Image(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged
         Try
             ' If neither RadioButton13 nor RadioButton12 is checked, the preview is left
             ' unchanged.
@@ -289,8 +289,8 @@ Partial Public Class MainForm
                 ' This is the shell verb used on the template file. It takes effect only because
                 ' UseShellExecute is left at its default here.
                 .Verb = "new"
-                ' The branch order and radio pairs here must match UpdatePrimaryImage and
-                ' UpdateSecondaryImage, so the preview shows the template that is about to open.
+                ' The branch order and radio pairs here must match UpdateKind1Image and
+                ' UpdateKind2Image, so the preview shows the template that is about to open.
                 If AppConstants.SerialLines(2) Then
                     If RadioButton14.Checked Then
                         If RadioButton10.Checked Then

@@ -74,7 +74,7 @@ Partial Public Class MainForm
 
 #Region "---イベント処理 (Form1)---"
 
-    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub OpenWebsiteFromLogo(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         Try
 
@@ -152,8 +152,8 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    '「新規登録」ボタンが押されたとき
-    Private Sub RefreshButtonLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    '「新規作成」ボタンが押されたとき
+    Private Sub ShowNewPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Try
             'カーソルがビジー状態（Default以外：WaitCursor等)なら中止 
             If Me.Cursor <> Cursors.Default Then
@@ -254,7 +254,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ShowSearchPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub ShowCompanyPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         Try
 
@@ -278,8 +278,8 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    '「基本設定」ボタンが押されたとき
-    Private Sub ShowInputPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    '「ライセンス」ボタンが押されたとき
+    Private Sub ShowLicensePanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Try
             'カーソルがビジー状態（Default以外：WaitCursor等)なら中止 
             If Me.Cursor <> Cursors.Default Then
@@ -336,8 +336,8 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    '「CSVファイル出力」ボタンが押されたとき
-    Private Sub FocusResultPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    '「サポート」ボタンが押されたとき
+    Private Sub ShowSupportPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
             'カーソルがビジー状態（Default以外：WaitCursor等)なら中止 
             If Me.Cursor <> Cursors.Default Then
@@ -372,7 +372,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ClickPrimaryButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLinkLabel.Click
+    Private Sub ClickNewButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLinkLabel.Click
         Try
             ' PerformClick goes through the Button8 handler, so the busy-cursor check still
             ' applies. It does nothing when Button8 is disabled or hidden.
@@ -384,7 +384,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ClickSecondaryButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseLinkLabel.Click
+    Private Sub ClickOpenButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseLinkLabel.Click
         Try
             ' This routes through the Button4 handler and its busy-cursor check. It does nothing
             ' when Button4 is disabled or hidden.

@@ -277,7 +277,6 @@ Partial Public Class MainForm
     Private Sub OpenSelectedDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             Dim ProcessStartInfo As New ProcessStartInfo
-            Dim Process As New Process
             ' The wait cursor is set only while a launch is in progress, so a click during a
             ' launch does nothing.
             If Not Cursor() = Cursors.Default Then
@@ -375,7 +374,6 @@ Partial Public Class MainForm
             ' Only the first process named EXCEL is minimized, so the new document is not hidden
             ' behind an Excel window that is already open.
             Dim TmpGetProcess As Process() = Process.GetProcesses()
-            Dim TmpProcess As New ProcessStartInfo
             Dim Xx As Process
             For Each Xx In TmpGetProcess
                 ' A process can exit or refuse access while it is being read. That error is

@@ -167,12 +167,12 @@ Partial Public Class MainForm
                 ' Both layouts keep the right edge of Button3 at 712 (538 + 174 = 584 + 128), so
                 ' the wider sample image grows leftward only.
                 Button3.Location = New Point(538, 480)
-                Button3.Size = New Point(174, 41)
+                Button3.Size = New Size(174, 41)
             Else
                 RadioButton11.Enabled = True
                 Button3.Image = Resources.ImageResources.NewEntryImage
                 Button3.Location = New Point(584, 480)
-                Button3.Size = New Point(128, 41)
+                Button3.Size = New Size(128, 41)
             End If
 
             ' The reset runs only when Panel3 is not already showing, so pressing the button again
@@ -199,8 +199,6 @@ Partial Public Class MainForm
 
     '「ファイルを開く」ボタンが押されたとき
     Private Sub BrowseDrawingFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-
-        Dim myExcel As Process
 
         Try
             'カーソルがビジー状態（Default以外）なら中止 
@@ -231,7 +229,6 @@ Partial Public Class MainForm
             If FileOpenDialog.ShowDialog() = DialogResult.OK Then
 
                 Dim psi As New ProcessStartInfo()
-                myExcel = New Process
 
                 With psi
                     'コンソール・ウィンドウを開かない
@@ -257,9 +254,6 @@ Partial Public Class MainForm
     Private Sub ShowCompanyPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         Try
-
-            Dim ds As DataSet = Nothing
-            Dim dt As DataTable = Nothing
 
             'カーソルがビジー状態（Default以外：WaitCursor等)なら中止 
             If Me.Cursor <> Cursors.Default Then

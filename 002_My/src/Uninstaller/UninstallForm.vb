@@ -5,18 +5,18 @@ Imports Microsoft.Win32
 Namespace Uninstaller
 Public Class UninstallForm
 
-    Private Const P_IGNORED1 As String = "1234567890"
+    Private Const P_ARGUMENT As String = "1234567890"
     Private Const P_GDIPLUS As String = "\gdiplus.dll"
     Private Const P_MSCOMCT2 As String = "\MSCOMCT2.OCX"
-    Private Const P_ステマニュアル As String = "\『販売図面デラックス』ユーザーマニュアル.lnk"
+    Private Const P_マニュアルIcon As String = "\『販売図面デラックス』ユーザーマニュアル.lnk"
     Private Const P_デスクトップIcon As String = "\販売図面DX.lnk"
     Private Const P_SOLMEVIARegistryKey1 As String = "SOFTWARE\SOLMEVIA"
     Private Const P_SOLMEVIARegistryKey2 As String = "Software\VB and VBA Program Settings\SOLMEVIA\setting"
     Private Const P_SOLMEVIARegistryKey3 As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\hzdx"
     Private Const P_InstallPath As String = "InstallPath"
-    Private Const P_SubKey1 As String = "\プログラム\販売図面デラックス"
-    Private Const P_SubKey2 As String = "\SOLMEVIA\販売図面デラックス"
-    Private Const P_SubKey3 As String = "C:\WINDOWS\ｽﾀｰﾄ ﾒﾆｭｰ\ﾌﾟﾛｸﾞﾗﾑ\販売図面デラックス"
+    Private Const P_StartMenuFolder As String = "\プログラム\販売図面デラックス"
+    Private Const P_DataFolder As String = "\SOLMEVIA\販売図面デラックス"
+    Private Const P_OldStartMenuFolder As String = "C:\WINDOWS\ｽﾀｰﾄ ﾒﾆｭｰ\ﾌﾟﾛｸﾞﾗﾑ\販売図面デラックス"
     Private Const P_PSWCKR As String = "Software\VB and VBA Program Settings\PSWCKR"
     Private Const P_PSWCKR2 As String = "Software\VB and VBA Program Settings\PSWCKR2"
     Private Const P_PSWCKRTWO As String = "Software\VB and VBA Program Settings\PSWCKRTWO"
@@ -37,7 +37,7 @@ Public Class UninstallForm
         For Each arg As String In cmdLineArgs
             ' Every argument is compared, including the executable path at index 0. The match is
             ' exact and case-sensitive.
-            If arg = P_IGNORED1 Then
+            If arg = P_ARGUMENT Then
                 isCalled = True
             End If
         Next
@@ -112,8 +112,8 @@ Public Class UninstallForm
 
         'デスクトップのショートカットを削除
         '通常のファイルのみ対象
-        If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & P_ステマニュアル) Then
-            Dim fi As New FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & P_ステマニュアル)
+        If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & P_マニュアルIcon) Then
+            Dim fi As New FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & P_マニュアルIcon)
             ' The read-only attribute is cleared so that Delete does not fail on a read-only
             ' shortcut.
             fi.Attributes = FileAttributes.Normal
@@ -136,16 +136,16 @@ Public Class UninstallForm
             End If
             Thread.Sleep(200)
         End If
-        If System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & P_SubKey1) Then
-            DeleteDirectory(Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & P_SubKey1)
+        If System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & P_StartMenuFolder) Then
+            DeleteDirectory(Environment.GetFolderPath(Environment.SpecialFolder.StartMenu) & P_StartMenuFolder)
         End If
         Thread.Sleep(200)
-        If System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & P_SubKey2) Then
-            DeleteDirectory(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & P_SubKey2)
+        If System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & P_DataFolder) Then
+            DeleteDirectory(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & P_DataFolder)
         End If
         Thread.Sleep(200)
-        If System.IO.Directory.Exists(P_SubKey3) Then
-            DeleteDirectory(P_SubKey3)
+        If System.IO.Directory.Exists(P_OldStartMenuFolder) Then
+            DeleteDirectory(P_OldStartMenuFolder)
         End If
         Thread.Sleep(200)
         store = Registry.CurrentUser.OpenSubKey(P_SOLMEVIARegistryKey2)

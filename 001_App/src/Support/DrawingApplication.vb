@@ -1,5 +1,3 @@
-Imports System.Drawing.Bitmap
-Imports System.Drawing.Imaging
 Imports Microsoft.Win32 'レジストリ処理で使用
 
 Namespace My
@@ -61,7 +59,7 @@ Partial Friend Class MyApplication
     End Sub
 
     '同じプログラムが二重起動したときの処理（本体側）
-    Private Sub Form1_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
+    Private Sub DrawingApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
 
         Try
             MsgBox(AppConstants.AppName & AppConstants.AlreadyRunningMessage, MsgBoxStyle.Information, AppConstants.AppName)

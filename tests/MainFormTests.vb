@@ -105,9 +105,9 @@ Public Class MainFormTests
             Click(form.Button6)
             Assert.True(form.Panel2.Visible)
             ' The host has no browser or PDF reader: the links end in the logged error and the manual's message.
-            Assert.Single(Click(form.ShowPagesLinkLabel))
+            Assert.Single(Click(form._onlineLabel))
             Assert.Contains("Win32Exception", File.ReadAllText(log))
-            Assert.Equal({AppConstants.AdobeReaderNotInstalledMessage}, Click(form.ShowHelpLinkLabel))
+            Assert.Equal({AppConstants.AdobeReaderNotInstalledMessage}, Click(form._pdfLabel))
         End Using
     End Sub
 
@@ -140,10 +140,10 @@ Public Class MainFormTests
 
     <Fact> Public Sub MenuLabelsTurnRedOnHoverAndBlueOnLeave()
         Using form As MainForm = ShowMainForm()
-            Invoke(form.SaveLinkLabel, "OnMouseHover", EventArgs.Empty)
-            Assert.Equal(Color.Red, form.SaveLinkLabel.ForeColor)
-            Invoke(form.SaveLinkLabel, "OnMouseLeave", EventArgs.Empty)
-            Assert.Equal(Color.Blue, form.SaveLinkLabel.ForeColor)
+            Invoke(form._newLabel, "OnMouseHover", EventArgs.Empty)
+            Assert.Equal(Color.Red, form._newLabel.ForeColor)
+            Invoke(form._newLabel, "OnMouseLeave", EventArgs.Empty)
+            Assert.Equal(Color.Blue, form._newLabel.ForeColor)
         End Using
     End Sub
 

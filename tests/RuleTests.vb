@@ -69,13 +69,13 @@ Public Class RuleTests
             form.RadioButton13.Checked = True
             Assert.False(form.RadioButton2.Enabled)
             Assert.True(form.RadioButton1.Enabled)
-            Assert.True(form.SizeLabel.Visible)
+            Assert.True(form._sampleLabel5.Visible)
 
             form.RadioButton12.Checked = True
             Assert.True(form.RadioButton2.Enabled)
             Assert.False(form.RadioButton1.Enabled)
-            Assert.True(form.VersionLabel.Visible)
-            Assert.False(form.SizeLabel.Visible)
+            Assert.True(form._sampleLabel4.Visible)
+            Assert.False(form._sampleLabel5.Visible)
         End Using
     End Sub
 
@@ -83,7 +83,7 @@ Public Class RuleTests
         Registry.CurrentUser.DeleteSubKeyTree(AppConstants.CompanyRegistryPath, False)
         Using form As MainForm = ShowMainForm()
             Assert.Equal("TEL：", form.ComboBox3.Text)
-            Assert.Equal("FAX：", form.SortComboBox.Text)
+            Assert.Equal("FAX：", form._faxComboBox.Text)
         End Using
 
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(AppConstants.CompanyRegistryPath)
@@ -92,7 +92,7 @@ Public Class RuleTests
         End Using
         Using form As MainForm = ShowMainForm()
             Assert.Equal("URL：", form.ComboBox3.Text)
-            Assert.Equal(String.Empty, form.SortComboBox.Text)
+            Assert.Equal(String.Empty, form._faxComboBox.Text)
         End Using
     End Sub
 

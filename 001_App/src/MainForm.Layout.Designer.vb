@@ -15,17 +15,17 @@ Partial Class MainForm
         Me.PathLabel = New System.Windows.Forms.Label()
         Me.NameLabel = New System.Windows.Forms.Label()
         Me.HintLabel = New System.Windows.Forms.Label()
-        Me.PrintLinkLabel = New System.Windows.Forms.Label()
+        Me._exitLabel = New System.Windows.Forms.Label()
         Me.ValueLabel = New System.Windows.Forms.Label()
-        Me.OpenLinkLabel = New System.Windows.Forms.Label()
+        Me._supportLabel = New System.Windows.Forms.Label()
         Me.TotalLabel = New System.Windows.Forms.Label()
-        Me.ExportLinkLabel = New System.Windows.Forms.Label()
+        Me._licenceTitleLabel = New System.Windows.Forms.Label()
         Me.DetailLabel = New System.Windows.Forms.Label()
-        Me.HelpLinkLabel = New System.Windows.Forms.Label()
+        Me._companyLabel = New System.Windows.Forms.Label()
         Me.TimeLabel = New System.Windows.Forms.Label()
-        Me.CloseLinkLabel = New System.Windows.Forms.Label()
+        Me._openDialogLabel = New System.Windows.Forms.Label()
         Me.FooterLabel = New System.Windows.Forms.Label()
-        Me.SaveLinkLabel = New System.Windows.Forms.Label()
+        Me._newLabel = New System.Windows.Forms.Label()
         Me.CaptionLabel = New System.Windows.Forms.Label()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
@@ -34,7 +34,7 @@ Partial Class MainForm
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button9 = New System.Windows.Forms.Button()
         Me.Panel4 = New System.Windows.Forms.Panel()
-        Me.SortComboBox = New System.Windows.Forms.ComboBox()
+        Me._faxComboBox = New System.Windows.Forms.ComboBox()
         Me.ComboBox3 = New System.Windows.Forms.ComboBox()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
@@ -71,8 +71,8 @@ Partial Class MainForm
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.SizeLabel = New System.Windows.Forms.Label()
-        Me.VersionLabel = New System.Windows.Forms.Label()
+        Me._sampleLabel5 = New System.Windows.Forms.Label()
+        Me._sampleLabel4 = New System.Windows.Forms.Label()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
         Me.RadioButton3 = New System.Windows.Forms.RadioButton()
@@ -98,9 +98,9 @@ Partial Class MainForm
         Me.RadioButton13 = New System.Windows.Forms.RadioButton()
         Me.RadioButton14 = New System.Windows.Forms.RadioButton()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.ShowHelpLinkLabel = New System.Windows.Forms.Label()
-        Me.ShowDetailsLinkLabel = New System.Windows.Forms.Label()
-        Me.ShowPagesLinkLabel = New System.Windows.Forms.Label()
+        Me._pdfLabel = New System.Windows.Forms.Label()
+        Me._mailLabel = New System.Windows.Forms.Label()
+        Me._onlineLabel = New System.Windows.Forms.Label()
         Me.DateLabel = New System.Windows.Forms.Label()
         Me.RevisionLabel = New System.Windows.Forms.Label()
         Me.CodeLabel = New System.Windows.Forms.Label()
@@ -175,17 +175,17 @@ Partial Class MainForm
         Me.ContentPanel.Controls.Add(Me.PathLabel)
         Me.ContentPanel.Controls.Add(Me.NameLabel)
         Me.ContentPanel.Controls.Add(Me.HintLabel)
-        Me.ContentPanel.Controls.Add(Me.PrintLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._exitLabel)
         Me.ContentPanel.Controls.Add(Me.ValueLabel)
-        Me.ContentPanel.Controls.Add(Me.OpenLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._supportLabel)
         Me.ContentPanel.Controls.Add(Me.TotalLabel)
-        Me.ContentPanel.Controls.Add(Me.ExportLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._licenceTitleLabel)
         Me.ContentPanel.Controls.Add(Me.DetailLabel)
-        Me.ContentPanel.Controls.Add(Me.HelpLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._companyLabel)
         Me.ContentPanel.Controls.Add(Me.TimeLabel)
-        Me.ContentPanel.Controls.Add(Me.CloseLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._openDialogLabel)
         Me.ContentPanel.Controls.Add(Me.FooterLabel)
-        Me.ContentPanel.Controls.Add(Me.SaveLinkLabel)
+        Me.ContentPanel.Controls.Add(Me._newLabel)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel)
         Me.ContentPanel.Location = New System.Drawing.Point(358, 12)
         Me.ContentPanel.Name = "pnlTop"
@@ -227,17 +227,17 @@ Partial Class MainForm
         '
         'lblExit
         '
-        Me.PrintLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PrintLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.PrintLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.PrintLinkLabel.Image = Global.Resources.ImageResources.ExitImage
-        Me.PrintLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.PrintLinkLabel.Location = New System.Drawing.Point(423, 388)
-        Me.PrintLinkLabel.Name = "lblExit"
-        Me.PrintLinkLabel.Size = New System.Drawing.Size(120, 36)
-        Me.PrintLinkLabel.TabIndex = 39
-        Me.PrintLinkLabel.Text = "終　了"
-        Me.PrintLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._exitLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._exitLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._exitLabel.ForeColor = System.Drawing.Color.Blue
+        Me._exitLabel.Image = Global.Resources.ImageResources.ExitImage
+        Me._exitLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._exitLabel.Location = New System.Drawing.Point(423, 388)
+        Me._exitLabel.Name = "lblExit"
+        Me._exitLabel.Size = New System.Drawing.Size(120, 36)
+        Me._exitLabel.TabIndex = 39
+        Me._exitLabel.Text = "終　了"
+        Me._exitLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label22
         '
@@ -251,17 +251,17 @@ Partial Class MainForm
         '
         'lblSupport
         '
-        Me.OpenLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.OpenLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.OpenLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.OpenLinkLabel.Image = Global.Resources.ImageResources.SupportImage
-        Me.OpenLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.OpenLinkLabel.Location = New System.Drawing.Point(423, 284)
-        Me.OpenLinkLabel.Name = "lblSupport"
-        Me.OpenLinkLabel.Size = New System.Drawing.Size(131, 36)
-        Me.OpenLinkLabel.TabIndex = 37
-        Me.OpenLinkLabel.Text = "サポート"
-        Me.OpenLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._supportLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._supportLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._supportLabel.ForeColor = System.Drawing.Color.Blue
+        Me._supportLabel.Image = Global.Resources.ImageResources.SupportImage
+        Me._supportLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._supportLabel.Location = New System.Drawing.Point(423, 284)
+        Me._supportLabel.Name = "lblSupport"
+        Me._supportLabel.Size = New System.Drawing.Size(131, 36)
+        Me._supportLabel.TabIndex = 37
+        Me._supportLabel.Text = "サポート"
+        Me._supportLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label24
         '
@@ -275,17 +275,17 @@ Partial Class MainForm
         '
         'lblLisence
         '
-        Me.ExportLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ExportLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ExportLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ExportLinkLabel.Image = Global.Resources.ImageResources.LicenceImage
-        Me.ExportLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ExportLinkLabel.Location = New System.Drawing.Point(423, 186)
-        Me.ExportLinkLabel.Name = "lblLisence"
-        Me.ExportLinkLabel.Size = New System.Drawing.Size(145, 36)
-        Me.ExportLinkLabel.TabIndex = 35
-        Me.ExportLinkLabel.Text = "ライセンス"
-        Me.ExportLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._licenceTitleLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._licenceTitleLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._licenceTitleLabel.ForeColor = System.Drawing.Color.Blue
+        Me._licenceTitleLabel.Image = Global.Resources.ImageResources.LicenceImage
+        Me._licenceTitleLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._licenceTitleLabel.Location = New System.Drawing.Point(423, 186)
+        Me._licenceTitleLabel.Name = "lblLisence"
+        Me._licenceTitleLabel.Size = New System.Drawing.Size(145, 36)
+        Me._licenceTitleLabel.TabIndex = 35
+        Me._licenceTitleLabel.Text = "ライセンス"
+        Me._licenceTitleLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label18
         '
@@ -299,17 +299,17 @@ Partial Class MainForm
         '
         'lblCompany
         '
-        Me.HelpLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.HelpLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.HelpLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.HelpLinkLabel.Image = Global.Resources.ImageResources.OfficeImage
-        Me.HelpLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.HelpLinkLabel.Location = New System.Drawing.Point(129, 388)
-        Me.HelpLinkLabel.Name = "lblCompany"
-        Me.HelpLinkLabel.Size = New System.Drawing.Size(137, 36)
-        Me.HelpLinkLabel.TabIndex = 33
-        Me.HelpLinkLabel.Text = "会社情報"
-        Me.HelpLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._companyLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._companyLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._companyLabel.ForeColor = System.Drawing.Color.Blue
+        Me._companyLabel.Image = Global.Resources.ImageResources.OfficeImage
+        Me._companyLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._companyLabel.Location = New System.Drawing.Point(129, 388)
+        Me._companyLabel.Name = "lblCompany"
+        Me._companyLabel.Size = New System.Drawing.Size(137, 36)
+        Me._companyLabel.TabIndex = 33
+        Me._companyLabel.Text = "会社情報"
+        Me._companyLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label16
         '
@@ -323,17 +323,17 @@ Partial Class MainForm
         '
         'lblOpenDialog
         '
-        Me.CloseLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CloseLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.CloseLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.CloseLinkLabel.Image = Global.Resources.ImageResources.OpenImage
-        Me.CloseLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.CloseLinkLabel.Location = New System.Drawing.Point(129, 284)
-        Me.CloseLinkLabel.Name = "lblOpenDialog"
-        Me.CloseLinkLabel.Size = New System.Drawing.Size(112, 36)
-        Me.CloseLinkLabel.TabIndex = 31
-        Me.CloseLinkLabel.Text = "開　く"
-        Me.CloseLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._openDialogLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._openDialogLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._openDialogLabel.ForeColor = System.Drawing.Color.Blue
+        Me._openDialogLabel.Image = Global.Resources.ImageResources.OpenImage
+        Me._openDialogLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._openDialogLabel.Location = New System.Drawing.Point(129, 284)
+        Me._openDialogLabel.Name = "lblOpenDialog"
+        Me._openDialogLabel.Size = New System.Drawing.Size(112, 36)
+        Me._openDialogLabel.TabIndex = 31
+        Me._openDialogLabel.Text = "開　く"
+        Me._openDialogLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label15
         '
@@ -347,17 +347,17 @@ Partial Class MainForm
         '
         'lblNew
         '
-        Me.SaveLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.SaveLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SaveLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.SaveLinkLabel.Image = CType(resources.GetObject("lblNew.Image"), System.Drawing.Image)
-        Me.SaveLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.SaveLinkLabel.Location = New System.Drawing.Point(129, 186)
-        Me.SaveLinkLabel.Name = "lblNew"
-        Me.SaveLinkLabel.Size = New System.Drawing.Size(137, 36)
-        Me.SaveLinkLabel.TabIndex = 29
-        Me.SaveLinkLabel.Text = "新規作成"
-        Me.SaveLinkLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        Me._newLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._newLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._newLabel.ForeColor = System.Drawing.Color.Blue
+        Me._newLabel.Image = CType(resources.GetObject("lblNew.Image"), System.Drawing.Image)
+        Me._newLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._newLabel.Location = New System.Drawing.Point(129, 186)
+        Me._newLabel.Name = "lblNew"
+        Me._newLabel.Size = New System.Drawing.Size(137, 36)
+        Me._newLabel.TabIndex = 29
+        Me._newLabel.Text = "新規作成"
+        Me._newLabel.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'Label14
         '
@@ -475,7 +475,7 @@ Partial Class MainForm
         'pnlCompany
         '
         Me.Panel4.BackgroundImage = Global.Resources.ImageResources.BackCompany
-        Me.Panel4.Controls.Add(Me.SortComboBox)
+        Me.Panel4.Controls.Add(Me._faxComboBox)
         Me.Panel4.Controls.Add(Me.ComboBox3)
         Me.Panel4.Controls.Add(Me.Label26)
         Me.Panel4.Controls.Add(Me.Label21)
@@ -502,12 +502,12 @@ Partial Class MainForm
         '
         'cmbFax
         '
-        Me.SortComboBox.FormattingEnabled = True
-        Me.SortComboBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.SortComboBox.Location = New System.Drawing.Point(105, 428)
-        Me.SortComboBox.Name = "cmbFax"
-        Me.SortComboBox.Size = New System.Drawing.Size(107, 20)
-        Me.SortComboBox.TabIndex = 8
+        Me._faxComboBox.FormattingEnabled = True
+        Me._faxComboBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me._faxComboBox.Location = New System.Drawing.Point(105, 428)
+        Me._faxComboBox.Name = "cmbFax"
+        Me._faxComboBox.Size = New System.Drawing.Size(107, 20)
+        Me._faxComboBox.TabIndex = 8
         '
         'cmbTel
         '
@@ -894,8 +894,8 @@ Partial Class MainForm
         '
         'grpKind2
         '
-        Me.GroupBox1.Controls.Add(Me.SizeLabel)
-        Me.GroupBox1.Controls.Add(Me.VersionLabel)
+        Me.GroupBox1.Controls.Add(Me._sampleLabel5)
+        Me.GroupBox1.Controls.Add(Me._sampleLabel4)
         Me.GroupBox1.Controls.Add(Me.RadioButton1)
         Me.GroupBox1.Controls.Add(Me.RadioButton2)
         Me.GroupBox1.Controls.Add(Me.RadioButton3)
@@ -909,25 +909,25 @@ Partial Class MainForm
         '
         'lblSample5
         '
-        Me.SizeLabel.AutoSize = True
-        Me.SizeLabel.ForeColor = System.Drawing.Color.Red
-        Me.SizeLabel.Location = New System.Drawing.Point(78, 64)
-        Me.SizeLabel.Name = "lblSample5"
-        Me.SizeLabel.Size = New System.Drawing.Size(43, 12)
-        Me.SizeLabel.TabIndex = 12
-        Me.SizeLabel.Text = "サンプル"
-        Me.SizeLabel.Visible = False
+        Me._sampleLabel5.AutoSize = True
+        Me._sampleLabel5.ForeColor = System.Drawing.Color.Red
+        Me._sampleLabel5.Location = New System.Drawing.Point(78, 64)
+        Me._sampleLabel5.Name = "lblSample5"
+        Me._sampleLabel5.Size = New System.Drawing.Size(43, 12)
+        Me._sampleLabel5.TabIndex = 12
+        Me._sampleLabel5.Text = "サンプル"
+        Me._sampleLabel5.Visible = False
         '
         'lblSample4
         '
-        Me.VersionLabel.AutoSize = True
-        Me.VersionLabel.ForeColor = System.Drawing.Color.Red
-        Me.VersionLabel.Location = New System.Drawing.Point(78, 42)
-        Me.VersionLabel.Name = "lblSample4"
-        Me.VersionLabel.Size = New System.Drawing.Size(43, 12)
-        Me.VersionLabel.TabIndex = 11
-        Me.VersionLabel.Text = "サンプル"
-        Me.VersionLabel.Visible = False
+        Me._sampleLabel4.AutoSize = True
+        Me._sampleLabel4.ForeColor = System.Drawing.Color.Red
+        Me._sampleLabel4.Location = New System.Drawing.Point(78, 42)
+        Me._sampleLabel4.Name = "lblSample4"
+        Me._sampleLabel4.Size = New System.Drawing.Size(43, 12)
+        Me._sampleLabel4.TabIndex = 11
+        Me._sampleLabel4.Text = "サンプル"
+        Me._sampleLabel4.Visible = False
         '
         'rdoMulti_4
         '
@@ -1192,9 +1192,9 @@ Partial Class MainForm
         'pnlSupport
         '
         Me.Panel2.BackgroundImage = Global.Resources.ImageResources.BackSupport
-        Me.Panel2.Controls.Add(Me.ShowHelpLinkLabel)
-        Me.Panel2.Controls.Add(Me.ShowDetailsLinkLabel)
-        Me.Panel2.Controls.Add(Me.ShowPagesLinkLabel)
+        Me.Panel2.Controls.Add(Me._pdfLabel)
+        Me.Panel2.Controls.Add(Me._mailLabel)
+        Me.Panel2.Controls.Add(Me._onlineLabel)
         Me.Panel2.Controls.Add(Me.DateLabel)
         Me.Panel2.Controls.Add(Me.RevisionLabel)
         Me.Panel2.Controls.Add(Me.CodeLabel)
@@ -1213,45 +1213,45 @@ Partial Class MainForm
         '
         'lblPDF
         '
-        Me.ShowHelpLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ShowHelpLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ShowHelpLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ShowHelpLinkLabel.Image = Global.Resources.ImageResources.PdfImage
-        Me.ShowHelpLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ShowHelpLinkLabel.Location = New System.Drawing.Point(416, 161)
-        Me.ShowHelpLinkLabel.Name = "lblPDF"
-        Me.ShowHelpLinkLabel.Size = New System.Drawing.Size(182, 56)
-        Me.ShowHelpLinkLabel.TabIndex = 38
-        Me.ShowHelpLinkLabel.Text = "PDFマニュアル"
-        Me.ShowHelpLinkLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me._pdfLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._pdfLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._pdfLabel.ForeColor = System.Drawing.Color.Blue
+        Me._pdfLabel.Image = Global.Resources.ImageResources.PdfImage
+        Me._pdfLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._pdfLabel.Location = New System.Drawing.Point(416, 161)
+        Me._pdfLabel.Name = "lblPDF"
+        Me._pdfLabel.Size = New System.Drawing.Size(182, 56)
+        Me._pdfLabel.TabIndex = 38
+        Me._pdfLabel.Text = "PDFマニュアル"
+        Me._pdfLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblMail
         '
-        Me.ShowDetailsLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ShowDetailsLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ShowDetailsLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ShowDetailsLinkLabel.Image = Global.Resources.ImageResources.MailImage
-        Me.ShowDetailsLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ShowDetailsLinkLabel.Location = New System.Drawing.Point(93, 339)
-        Me.ShowDetailsLinkLabel.Name = "lblMail"
-        Me.ShowDetailsLinkLabel.Size = New System.Drawing.Size(198, 56)
-        Me.ShowDetailsLinkLabel.TabIndex = 37
-        Me.ShowDetailsLinkLabel.Text = "メールでの問合せ"
-        Me.ShowDetailsLinkLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me._mailLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._mailLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._mailLabel.ForeColor = System.Drawing.Color.Blue
+        Me._mailLabel.Image = Global.Resources.ImageResources.MailImage
+        Me._mailLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._mailLabel.Location = New System.Drawing.Point(93, 339)
+        Me._mailLabel.Name = "lblMail"
+        Me._mailLabel.Size = New System.Drawing.Size(198, 56)
+        Me._mailLabel.TabIndex = 37
+        Me._mailLabel.Text = "メールでの問合せ"
+        Me._mailLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblOnline
         '
-        Me.ShowPagesLinkLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ShowPagesLinkLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ShowPagesLinkLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ShowPagesLinkLabel.Image = Global.Resources.ImageResources.OnlineImage
-        Me.ShowPagesLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ShowPagesLinkLabel.Location = New System.Drawing.Point(93, 161)
-        Me.ShowPagesLinkLabel.Name = "lblOnline"
-        Me.ShowPagesLinkLabel.Size = New System.Drawing.Size(198, 56)
-        Me.ShowPagesLinkLabel.TabIndex = 36
-        Me.ShowPagesLinkLabel.Text = "オンラインサポート"
-        Me.ShowPagesLinkLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me._onlineLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._onlineLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me._onlineLabel.ForeColor = System.Drawing.Color.Blue
+        Me._onlineLabel.Image = Global.Resources.ImageResources.OnlineImage
+        Me._onlineLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._onlineLabel.Location = New System.Drawing.Point(93, 161)
+        Me._onlineLabel.Name = "lblOnline"
+        Me._onlineLabel.Size = New System.Drawing.Size(198, 56)
+        Me._onlineLabel.TabIndex = 36
+        Me._onlineLabel.Text = "オンラインサポート"
+        Me._onlineLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label21
         '

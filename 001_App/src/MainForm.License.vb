@@ -163,7 +163,7 @@ Partial Public Class MainForm
   ''' <summary>
   ''' The URL opens with the shell's default handler. Failures are logged and shown, not rethrown.
   ''' </summary>
-  Private Sub OpenProductSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPagesLinkLabel.Click
+  Private Sub OpenProductSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _onlineLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.ProductWebsiteUrl)
     Catch ex As Exception
@@ -172,7 +172,7 @@ Partial Public Class MainForm
     End Try
   End Sub
 
-  Private Sub OpenSupportSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.Click
+  Private Sub OpenSupportSite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailLabel.Click
     Try
       Call System.Diagnostics.Process.Start(AppConstants.SupportQuestionUrl)
     Catch ex As Exception
@@ -185,7 +185,7 @@ Partial Public Class MainForm
   ''' Win32Exception is taken to mean no program opens the manual, so it gets its own message and is
   ''' not logged. Other errors are logged.
   ''' </summary>
-  Private Sub OpenManual(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelpLinkLabel.Click
+  Private Sub OpenManual(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _pdfLabel.Click
     Try
       Dim psi As New System.Diagnostics.ProcessStartInfo
 
@@ -238,7 +238,7 @@ Partial Public Class MainForm
 
   ''' <summary>
   ''' sender is matched by its ToString text, not by reference. Any other sender only clears and
-  ''' enables RadioButton1 to 3. VersionLabel is hidden in both Kyoju cases.
+  ''' enables RadioButton1 to 3. _sampleLabel4 is hidden in both Kyoju cases.
   ''' </summary>
   Private Sub ApplyMultiMode(ByVal sender As Object, ByVal flag As Boolean)
     Try
@@ -254,21 +254,21 @@ Partial Public Class MainForm
         Me.RadioButton3.Enabled = flag
         Me.RadioButton2.Enabled = flag
         If flag Then
-          Me.VersionLabel.Visible = False
-          Me.SizeLabel.Visible = False
+          Me._sampleLabel4.Visible = False
+          Me._sampleLabel5.Visible = False
         Else
-          Me.VersionLabel.Visible = False
-          Me.SizeLabel.Visible = True
+          Me._sampleLabel4.Visible = False
+          Me._sampleLabel5.Visible = True
         End If
       ElseIf sender.ToString = "rdoMulti_Jigyo" Then
         Me.RadioButton3.Enabled = flag
         Me.RadioButton1.Enabled = flag
         If flag Then
-          Me.VersionLabel.Visible = False
-          Me.SizeLabel.Visible = False
+          Me._sampleLabel4.Visible = False
+          Me._sampleLabel5.Visible = False
         Else
-          Me.VersionLabel.Visible = True
-          Me.SizeLabel.Visible = False
+          Me._sampleLabel4.Visible = True
+          Me._sampleLabel5.Visible = False
         End If
       End If
     Catch ex As Exception
@@ -501,7 +501,7 @@ Partial Public Class MainForm
         .Items.Add("定休日：")
         .Items.Add("営業時間：")
       End With
-      With Me.SortComboBox
+      With Me._faxComboBox
         .Items.Add(String.Empty)
         .Items.Add("TEL：")
         .Items.Add("FAX：")
@@ -528,13 +528,13 @@ Partial Public Class MainForm
         Me.TextBox7.Text = CStr(regKey.GetValue(AppConstants.AddressLabel, String.Empty))
         Me.ComboBox3.Text = CStr(regKey.GetValue(AppConstants.Other1Label, String.Empty))
         Me.TextBox6.Text = CStr(regKey.GetValue(AppConstants.TelLabel, String.Empty))
-        Me.SortComboBox.Text = CStr(regKey.GetValue(AppConstants.Other2Label, String.Empty))
+        Me._faxComboBox.Text = CStr(regKey.GetValue(AppConstants.Other2Label, String.Empty))
         Me.TextBox5.Text = CStr(regKey.GetValue(AppConstants.FaxLabel, String.Empty))
         ' With at most one stored value, the contact labels default to TEL and FAX, overriding
         ' what was read above.
         If regKey.ValueCount <= 1 Then
           Me.ComboBox3.SelectedIndex = 1
-          Me.SortComboBox.SelectedIndex = 2
+          Me._faxComboBox.SelectedIndex = 2
         End If
         regKey.Close()
       End If

@@ -4,7 +4,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : 「会社情報」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickCompanyButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpLinkLabel.Click
+    Private Sub ClickCompanyButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _companyLabel.Click
         Try
             ' PerformClick raises the button's Click only when the button can be selected. A
             ' disabled or hidden Button9 makes this link do nothing.
@@ -18,7 +18,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : 「ライセンス」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickLicenseButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportLinkLabel.Click
+    Private Sub ClickLicenseButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _licenceTitleLabel.Click
         Try
             ' This link reuses Button7's handler, so the same rule applies: nothing happens if
             ' Button7 cannot be selected.
@@ -32,7 +32,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : 「サポート」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickSupportButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenLinkLabel.Click
+    Private Sub ClickSupportButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _supportLabel.Click
         Try
             ' This link forwards to Button6 in the same way.
             Button6.PerformClick()
@@ -45,7 +45,7 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : 「終了」ラベルのクリック
     '-------------------------------------------------------------------------------
-    Private Sub ClickExitButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintLinkLabel.Click
+    Private Sub ClickExitButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _exitLabel.Click
         Try
             ' This link forwards to Button5 in the same way.
             Button5.PerformClick()
@@ -58,57 +58,57 @@ Partial Public Class MainForm
     '-------------------------------------------------------------------------------
     '	処 理 名 : カーソルが乗ったラベルの色の切り替え
     '-------------------------------------------------------------------------------
-    Private Sub HighlightLabelRed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.MouseHover, ShowPagesLinkLabel.MouseHover, ShowHelpLinkLabel.MouseHover, HelpLinkLabel.MouseHover, ExportLinkLabel.MouseHover, OpenLinkLabel.MouseHover, PrintLinkLabel.MouseHover, SaveLinkLabel.MouseHover, CloseLinkLabel.MouseHover
+    Private Sub HighlightLabelRed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailLabel.MouseHover, _onlineLabel.MouseHover, _pdfLabel.MouseHover, _companyLabel.MouseHover, _licenceTitleLabel.MouseHover, _supportLabel.MouseHover, _exitLabel.MouseHover, _newLabel.MouseHover, _openDialogLabel.MouseHover
         Try
             ' The names compared here are the sender's Name property, not the field names in this
             ' class. A label whose Name matches none of them keeps its colour. The match is
             ' late-bound, so a sender with no Name member throws and is logged.
             If sender.name = "lblNew" Then
-                SaveLinkLabel.ForeColor = Color.Red
+                _newLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblOpenDialog" Then
-                CloseLinkLabel.ForeColor = Color.Red
+                _openDialogLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblCompany" Then
-                HelpLinkLabel.ForeColor = Color.Red
+                _companyLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblLisence" Then
-                ExportLinkLabel.ForeColor = Color.Red
+                _licenceTitleLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblSupport" Then
-                OpenLinkLabel.ForeColor = Color.Red
+                _supportLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblExit" Then
-                PrintLinkLabel.ForeColor = Color.Red
+                _exitLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblOnline" Then
-                ShowPagesLinkLabel.ForeColor = Color.Red
+                _onlineLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblMail" Then
-                ShowDetailsLinkLabel.ForeColor = Color.Red
+                _mailLabel.ForeColor = Color.Red
             ElseIf sender.name = "lblPDF" Then
-                ShowHelpLinkLabel.ForeColor = Color.Red
+                _pdfLabel.ForeColor = Color.Red
             End If
         Catch ex As Exception
             ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
         End Try
     End Sub
-    Private Sub HighlightLabelBlue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowDetailsLinkLabel.MouseLeave, ShowPagesLinkLabel.MouseLeave, ShowHelpLinkLabel.MouseLeave, HelpLinkLabel.MouseLeave, ExportLinkLabel.MouseLeave, OpenLinkLabel.MouseLeave, PrintLinkLabel.MouseLeave, SaveLinkLabel.MouseLeave, CloseLinkLabel.MouseLeave
+    Private Sub HighlightLabelBlue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailLabel.MouseLeave, _onlineLabel.MouseLeave, _pdfLabel.MouseLeave, _companyLabel.MouseLeave, _licenceTitleLabel.MouseLeave, _supportLabel.MouseLeave, _exitLabel.MouseLeave, _newLabel.MouseLeave, _openDialogLabel.MouseLeave
         Try
             ' This mapping must stay the same as the one in HighlightLabelRed. Otherwise a label
             ' turned red on hover stays red after the mouse leaves.
             If sender.name = "lblNew" Then
-                SaveLinkLabel.ForeColor = Color.Blue
+                _newLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblOpenDialog" Then
-                CloseLinkLabel.ForeColor = Color.Blue
+                _openDialogLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblCompany" Then
-                HelpLinkLabel.ForeColor = Color.Blue
+                _companyLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblLisence" Then
-                ExportLinkLabel.ForeColor = Color.Blue
+                _licenceTitleLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblSupport" Then
-                OpenLinkLabel.ForeColor = Color.Blue
+                _supportLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblExit" Then
-                PrintLinkLabel.ForeColor = Color.Blue
+                _exitLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblOnline" Then
-                ShowPagesLinkLabel.ForeColor = Color.Blue
+                _onlineLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblMail" Then
-                ShowDetailsLinkLabel.ForeColor = Color.Blue
+                _mailLabel.ForeColor = Color.Blue
             ElseIf sender.name = "lblPDF" Then
-                ShowHelpLinkLabel.ForeColor = Color.Blue
+                _pdfLabel.ForeColor = Color.Blue
             End If
         Catch ex As Exception
             ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
@@ -424,7 +424,7 @@ Partial Public Class MainForm
             registry.SetValue(AppConstants.AddressLabel, TextBox7.Text)
             registry.SetValue(AppConstants.Other1Label, ComboBox3.Text)
             registry.SetValue(AppConstants.TelLabel, TextBox6.Text)
-            registry.SetValue(AppConstants.Other2Label, SortComboBox.Text)
+            registry.SetValue(AppConstants.Other2Label, _faxComboBox.Text)
             registry.SetValue(AppConstants.FaxLabel, TextBox5.Text)
             ' The key is closed only after every value is written. The message below is shown only
             ' when all writes succeeded.

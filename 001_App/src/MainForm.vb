@@ -10,22 +10,15 @@ Partial Public Class MainForm
 #Region "---Windowsフォーム デザイナで生成されたコード (Form1)---"
 
 #Region "---変数宣言 (Form1)---"
-    Friend WithEvents SortComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents HeaderLabel As System.Windows.Forms.Label
     Friend WithEvents ContentPanel As System.Windows.Forms.Panel
-    Friend WithEvents SaveLinkLabel As System.Windows.Forms.Label
     Friend WithEvents CaptionLabel As System.Windows.Forms.Label
     Friend WithEvents FooterLabel As System.Windows.Forms.Label
     Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents PrintLinkLabel As System.Windows.Forms.Label
     Friend WithEvents ValueLabel As System.Windows.Forms.Label
-    Friend WithEvents OpenLinkLabel As System.Windows.Forms.Label
     Friend WithEvents TotalLabel As System.Windows.Forms.Label
-    Friend WithEvents ExportLinkLabel As System.Windows.Forms.Label
     Friend WithEvents DetailLabel As System.Windows.Forms.Label
-    Friend WithEvents HelpLinkLabel As System.Windows.Forms.Label
     Friend WithEvents TimeLabel As System.Windows.Forms.Label
-    Friend WithEvents CloseLinkLabel As System.Windows.Forms.Label
     Friend WithEvents FileOpenDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents PathLabel As System.Windows.Forms.Label
     Friend WithEvents NameLabel As System.Windows.Forms.Label
@@ -35,13 +28,8 @@ Partial Public Class MainForm
     Friend WithEvents AuthorLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents CountLabel As System.Windows.Forms.Label
-    Friend WithEvents SizeLabel As System.Windows.Forms.Label
-    Friend WithEvents VersionLabel As System.Windows.Forms.Label
     Friend WithEvents ErrorLabel As System.Windows.Forms.Label
     Friend WithEvents WarningLabel As System.Windows.Forms.Label
-    Friend WithEvents ShowPagesLinkLabel As System.Windows.Forms.Label
-    Friend WithEvents ShowDetailsLinkLabel As System.Windows.Forms.Label
-    Friend WithEvents ShowHelpLinkLabel As System.Windows.Forms.Label
     Friend WithEvents TipLabel As System.Windows.Forms.Label
     Friend WithEvents LegendLabel As System.Windows.Forms.Label
     Friend WithEvents UnitLabel As System.Windows.Forms.Label
@@ -343,7 +331,7 @@ Partial Public Class MainForm
                 Call ShowOnlyPanel(Panel2)
             End If
 
-            ShowPagesLinkLabel.Focus()
+            _onlineLabel.Focus()
         Catch ex As Exception
             ErrorLogger.WriteLog(Application.StartupPath, ex.ToString, AppConstants.ErrorLogFileName)
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppConstants.AppName)
@@ -366,7 +354,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ClickNewButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLinkLabel.Click
+    Private Sub ClickNewButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _newLabel.Click
         Try
             ' PerformClick goes through the Button8 handler, so the busy-cursor check still
             ' applies. It does nothing when Button8 is disabled or hidden.
@@ -378,7 +366,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ClickOpenButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseLinkLabel.Click
+    Private Sub ClickOpenButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _openDialogLabel.Click
         Try
             ' This routes through the Button4 handler and its busy-cursor check. It does nothing
             ' when Button4 is disabled or hidden.

@@ -156,7 +156,7 @@ Public Class MainFormTests
             Invoke(form, "OnKeyDown", New KeyEventArgs(Keys.Enter Or Keys.Shift))
             Assert.True(form.TextBox3.Focused)
 
-            ' After a licence deletion the panel asks for the product key and hides the register button.
+            ' After a licence deletion the panel shows the delete code and hides the register button.
             Click(form.Button8)
             AppConstants.SerialLines(3) = CStr(True)
             Click(form.Button7)

@@ -136,17 +136,17 @@ Partial Public Class MainForm
             key1.Close()
 
             ReDim AppConstants.SerialLines(4)
-            ' SetProductKeyLabel and SetSerialLabels read slots 4 and 0 from this array, so it
+            ' SetDeleteCodeFields and SetSerialLabels read slots 4 and 0 from this array, so it
             ' must be assigned before they are called.
             AppConstants.SerialLines = objCF.GenerateSerialNumbers(True)
 
             '元の物件へ戻す
-            Call SetProductKeyLabel(True)
+            Call SetDeleteCodeFields(True)
             Call SetPrimaryInput(False, AppConstants.RegisterButtonText)
             Call SetSerialLabels(False)
             Call SetInputFieldsVisible(False)
             Call LayoutNoticeLabels(False, True)
-            ' Focus goes to the product key box that SetProductKeyLabel has just shown.
+            ' Focus goes to the delete code box that SetDeleteCodeFields has just shown.
             Me.TextBox4.Focus()
             Me.TextBox4.SelectAll()
 
@@ -316,7 +316,7 @@ Partial Public Class MainForm
     End Try
   End Sub
 
-  Private Sub SetProductKeyLabel(ByVal visible As Boolean)
+  Private Sub SetDeleteCodeFields(ByVal visible As Boolean)
     Try
       Me.Label4.Visible = visible
       Me.TextBox4.Visible = visible

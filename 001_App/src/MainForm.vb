@@ -88,11 +88,11 @@ Partial Public Class MainForm
             ElseIf e.KeyCode = Keys.W And e.Control = True Then
                 If Panel1.Visible = True AndAlso Button1.Visible = False Then
                     ' Ctrl+W, while Panel1 is shown and Button1 is hidden, brings back the serial
-                    ' entry layout with the register caption and the product key label hidden.
+                    ' entry layout with the register caption and the delete code hidden.
                     Call SetPrimaryInput(True, AppConstants.RegisterButtonText)
                     Call SetSerialLabels(True)
                     Call SetInputFieldsVisible(True)
-                    Call SetProductKeyLabel(False)
+                    Call SetDeleteCodeFields(False)
                     Call LayoutNoticeLabels(False, False)
                 End If
             End If
@@ -292,7 +292,7 @@ Partial Public Class MainForm
 
                     Call LayoutNoticeLabels(False, False)
                 ElseIf AppConstants.SerialLines(2) = False And AppConstants.SerialLines(3) = True Then
-                    Call SetProductKeyLabel(True)
+                    Call SetDeleteCodeFields(True)
                     Call SetPrimaryInput(False, AppConstants.RegisterButtonText)
                     Call SetSerialLabels(False)
                     Call SetInputFieldsVisible(False)
